@@ -2,7 +2,7 @@ Imports Xunit
 
 Public Class RealColorDBFuncTests
     ''' <summary>rdata is 1-based and interleaved by wavelength: r{angle}_{wave} is rdata((wave-40)*5+angle+1).</summary>
-    Private Shared Sub AssertReflectances(ByVal row As DataRow, ByVal rdata() As Double)
+    Friend Shared Sub AssertReflectances(ByVal row As DataRow, ByVal rdata() As Double)
         For wave = 40 To 70
             For angle = 0 To 4
                 Assert.Equal(rdata((wave - 40) * 5 + angle + 1), CDbl(row("r" & angle & "_" & wave)))
@@ -10,7 +10,7 @@ Public Class RealColorDBFuncTests
         Next
     End Sub
 
-    Private Shared Function Reflectances(ByVal offset As Double) As Double()
+    Friend Shared Function Reflectances(ByVal offset As Double) As Double()
         Dim rdata(155) As Double
         For k = 1 To 155
             rdata(k) = offset + k + 0.5
