@@ -68,10 +68,9 @@ Public Module StandIn
                 w.WriteEndElement()
             Catch ex As Exception
                 status = 500
-                Dim inner = If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex)
                 w.WriteStartElement("Fault", Soap)
                 w.WriteElementString("faultcode", "soap:Server")
-                w.WriteElementString("faultstring", If(inner, ex).Message)
+                w.WriteElementString("faultstring", ex.Message)
                 ' A fault of the body carries a detail element; without one it reads as a header fault.
                 w.WriteElementString("detail", "")
                 w.WriteEndElement()
