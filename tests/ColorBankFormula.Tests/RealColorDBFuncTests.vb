@@ -72,6 +72,37 @@ Public Class RealColorDBFuncTests
     End Sub
 
     <Fact>
+    Public Sub FailedSaveKeepsEarlierRowsAndClosesTheConnection()
+        Module1.connStrUser = Db.ConnectionString
+        Dim code = Db.Unique("keep-")
+        Dim rdata = Reflectances(0)
+        Dim xyz = Values(0, 3)
+        RealColorDBFunc.RdataInsert(rdata, "metallic", code, "P", "G")
+        RealColorDBFunc.XyzInsert(xyz, code, "P", "G")
+        RealColorDBFunc.FiInsert(7.5, "cbsfc", code, "P", "G")
+
+        Dim bad(155) As Object
+        Array.Copy(Reflectances(1000), bad, 156)
+        bad(80) = ""
+        Assert.Throws(Of ArgumentException)(Sub() RealColorDBFunc.RdataInsert(bad, "metallic", code, "P", "G"))
+        Dim rows = Db.Query("select * from SOLRELIO_AUTO_REALCOLOR_RDATA_TBL where code=@p0", code).Rows
+        Assert.Equal(1, rows.Count)
+        AssertReflectances(rows(0), rdata)
+
+        Dim badXyz(4, 2) As Object
+        badXyz(2, 1) = "abc"
+        RealColorDBFunc.RdataInsert(rdata, "metallic", code, "P", "G")
+        Assert.Throws(Of ArgumentException)(Sub() RealColorDBFunc.XyzInsert(badXyz, code, "P", "G"))
+        AssertValues("SOLRELIO_AUTO_REALCOLOR_XYZ_TBL", code, "xyz", xyz)
+
+        RealColorDBFunc.RdataInsert(rdata, "metallic", code, "P", "G")
+        Assert.Throws(Of ArgumentException)(Sub() RealColorDBFunc.FiInsert("abc", "cbsfc", code, "P", "G"))
+        Assert.Equal(7.5, CDbl(Db.Query("select fi from SOLRELIO_AUTO_REALCOLOR_FI_TBL where code=@p0", code).Rows(0)(0)))
+        RealColorDBFunc.RdataInsert(rdata, "metallic", code, "P", "G")
+        RealColorDBFunc.FiInsert(7.5, "cbsfc", code, "P", "G")
+    End Sub
+
+    <Fact>
     Public Sub CcmSampleIsStoredUnderUserAndRenamedByIdx()
         Module1.connStrCCM = Db.ConnectionString
         Module1.wk_UserID = Db.Unique("user-")
@@ -83,6 +114,18 @@ Public Class RealColorDBFuncTests
         AssertReflectances(rows(0), rdata)
         RealColorDBFunc.s_NameCCMUpdate("Renamed 'sample'", rows(0)("idx"))
         Assert.Equal("Renamed 'sample'", Db.Query("select s_name from SOLRELIO_AUTO_SAMPLE_MASTER where idx=@p0", rows(0)("idx")).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub FailedCcmCallsCloseTheConnection()
+        Module1.connStrCCM = Db.ConnectionString
+        Module1.wk_UserID = Db.Unique("user-")
+        Dim bad(155) As Object
+        bad(80) = "abc"
+        Assert.Throws(Of ArgumentException)(Sub() RealColorDBFunc.RdataCCMInsert(bad))
+        Assert.Throws(Of ArgumentException)(Sub() RealColorDBFunc.s_NameCCMUpdate("name", "abc"))
+        RealColorDBFunc.RdataCCMInsert(Reflectances(0))
+        Assert.Equal(1, Db.Query("select * from SOLRELIO_AUTO_SAMPLE_MASTER where wk_UserID=@p0", Module1.wk_UserID).Rows.Count)
     End Sub
 
     <Fact>
