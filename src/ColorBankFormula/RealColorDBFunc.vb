@@ -16,7 +16,7 @@ Public Module RealColorDBFunc
             ' been checked. The delete is not in a transaction with the insert, so if the database
             ' refuses the insert the old row stays deleted.
             Dim sql = " delete from SOLRELIO_AUTO_REALCOLOR_RDATA_TBL "
-            sql = sql & " where code='" & SqlText(imixcode) & "' and gubun='" & SqlText(gubun) & "' and ptype='" & SqlText(itype) & "'"
+            sql = sql & " where code='" & setDbVal(imixcode) & "' and gubun='" & SqlText(gubun) & "' and ptype='" & SqlText(itype) & "'"
             Dim deleteSql = sql
             sql = "insert into SOLRELIO_AUTO_REALCOLOR_RDATA_TBL ( code, gubun, seq, ptype, "
             sql = sql & " r0_40,r0_41,r0_42,r0_43,r0_44,r0_45,r0_46,r0_47,r0_48,r0_49,r0_50,r0_51,r0_52,r0_53,r0_54,r0_55, "
