@@ -201,8 +201,8 @@ Public Module RealColorDBFunc
         ' now().
         sql = sql & " '" & SqlText(My.Settings.IDTEXT.ToString()) & "', '" & SqlText(getMacAddress().ToString()) & "', '" & DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss") & "') "
 
-        Dim helper As New QUASAZO_WebMethod.QUASAZO_SERVICE()
-        Call helper.queryExceRow(sql)
+        Dim service As New QUASAZO_WebMethod.QUASAZO_SERVICE()
+        Call service.queryExceRow(sql)
 
 
     End Sub
@@ -305,16 +305,16 @@ Public Module RealColorDBFunc
 
     Public Function getMacAddress()
 
-        Dim macs As System.Net.NetworkInformation.NetworkInterface() = System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
+        Dim interfaces As System.Net.NetworkInformation.NetworkInterface() = System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
 
         Dim mac As String
 
         ' This uses the first interface unless its address is empty, then falls back to the
         ' second. It throws if too few interfaces exist.
-        If macs(0).GetPhysicalAddress().ToString().Trim() <> "" Then
-            mac = macs(0).GetPhysicalAddress().ToString()
+        If interfaces(0).GetPhysicalAddress().ToString().Trim() <> "" Then
+            mac = interfaces(0).GetPhysicalAddress().ToString()
         Else
-            mac = macs(1).GetPhysicalAddress().ToString()
+            mac = interfaces(1).GetPhysicalAddress().ToString()
         End If
 
 
